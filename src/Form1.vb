@@ -112,7 +112,7 @@ Public Class Form1
             End If
             ' The "C" format uses the current culture's currency symbol and decimals, not a fixed
             ' dollar layout.
-            lbl_ResultsDisplay1.Text = Format(myFutureValue.FV, "C")
+            lbl_ResultsDisplay1.Text = Format(myFutureValue.FutureValue, "C")
 
             myFutureValue.InflationRate = Double.Parse(txt_InflationRate.Text)
             myFutureValue.TaxRate = Double.Parse(txt_TaxRate.Text)
@@ -123,7 +123,7 @@ Public Class Form1
             If rad_Years2.Checked = True Then
                 myFutureValue.Time = myFutureValue.Time * 12
             End If
-            lbl_ResultsDisplay2.Text = Format(myFutureValue.FV, "C")
+            lbl_ResultsDisplay2.Text = Format(myFutureValue.FutureValue, "C")
 
             myFutureValue.InflationRate = Double.Parse(txt_InflationRate.Text)
             myFutureValue.TaxRate = Double.Parse(txt_TaxRate.Text)
@@ -134,7 +134,7 @@ Public Class Form1
             If rad_Years3.Checked = True Then
                 myFutureValue.Time = myFutureValue.Time * 12
             End If
-            lbl_ResultsDisplay3.Text = Format(myFutureValue.FV, "C")
+            lbl_ResultsDisplay3.Text = Format(myFutureValue.FutureValue, "C")
         Catch
             MsgBox("Unable to perform calculations." & vbCrLf & "Make sure all values entered are valid numbers.")
         End Try
