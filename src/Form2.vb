@@ -150,6 +150,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Mono takes the caption out of this captionless-sized window when it is created: size it again
+        Me.ClientSize = New Size(311, 166)
     End Sub
 End Class

@@ -7,6 +7,7 @@ Public Class CompanionFormTests
         Using main = Open(Of Form1)(), form = Companion(Of Form2)(main, "frm2")
             Click(main, "btn_PaymentNeeded")
             Assert.True(form.Visible)
+            Assert.Equal(New Size(311, 166), form.ClientSize)
             Enter(form, "txt_FutureValue", "$1000")
             Enter(form, "txt_AnnualYield", "12")
             Check(form, "rad_Months", True)
