@@ -93,8 +93,8 @@ Public Class Form1
         RemoveChar(txt_StartingBalance3, "$")
         RemoveChar(txt_MonthlyContribution3, "$")
 
-        ' blackall disables Calculate and shows the results as current; any later edit calls
-        ' grayall, which greys them and enables the button again.
+        ' blackall disables Calculate and shows the results as current; any later edit, or a value
+        ' that fails to parse, calls grayall, which greys them and enables the button again.
         Try
             blackall()
             ' Every field is set before each FV read because one FutureValue object serves all
@@ -137,6 +137,7 @@ Public Class Form1
             lbl_ResultsDisplay3.Text = Format(myFutureValue.FutureValue, "C")
         Catch
             MsgBox("Unable to perform calculations." & vbCrLf & "Make sure all values entered are valid numbers.")
+            grayall()
         End Try
     End Sub
     Private Sub Chk_taxes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_taxes.CheckedChanged
@@ -158,6 +159,7 @@ Public Class Form1
             lbl_MessageDisplay.Text = "Tax-adjusted calculations are only an estimation." & vbCrLf
         Else
             myFutureValue.taxes = False
+            If chk_Inflation.Checked = True Then lbl_MessageDisplay.Text = "Inflation-adjusted calculations are only an estimation." & vbCrLf
         End If
         ' Recalculates straight away so the results reflect the new setting. The call works even
         ' while the button is disabled, and the sender argument is not used.
@@ -184,6 +186,7 @@ Public Class Form1
             lbl_MessageDisplay.Text = "Inflation-adjusted calculations are only an estimation." & vbCrLf
         Else
             myFutureValue.inflation = False
+            If Chk_taxes.Checked = True Then lbl_MessageDisplay.Text = "Tax-adjusted calculations are only an estimation." & vbCrLf
         End If
         btn_Calculate_Click(0, e)
     End Sub

@@ -65,11 +65,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub TextThatIsNoNumberShowsTheCalculationMessage()
+    Sub TextThatIsNoNumberShowsTheCalculationMessageAndLeavesResultsStale()
         Using form = Open(Of Form1)()
             Enter(form, "txt_AnnualYield3", "six")
             Dim message = MessageShownBy(Sub() Click(form, "btn_Calculate"))
             Assert.StartsWith("Unable to perform calculations.", message)
+            Assert.Equal(Color.Gray, Ctl(form, "lbl_ResultsDisplay1").ForeColor)
+            Assert.True(Ctl(form, "btn_Calculate").Enabled)
         End Using
     End Sub
 
