@@ -92,12 +92,16 @@ Partial Public Class Form2
             ' Avioids Dividing by 0 error that occurs in the next equation if P = 0 (happens when
             ' i = 0, which happens when the APR and/or years are set to 0
 
-            'for this situation a value of 0 is placed in the results label
-            'and the program ends
+            'for this situation, with no yield the future value is paid in n equal parts, and
+            'with no time a value of 0 is placed in the results label
             If P = 0 Then
-                ' P is 0 when the yield or the time is 0; this "0" is not formatted as currency
-                ' like the other results.
-                lbl_ResultsDisplay.Text = "0"
+                ' P is 0 when the yield or the time is 0; the "0" for no time is not formatted as
+                ' currency like the other results.
+                If n <> 0 Then
+                    lbl_ResultsDisplay.Text = Format((FV / n), "C")
+                Else
+                    lbl_ResultsDisplay.Text = "0"
+                End If
             Else
                 ' Equation to calculate the answer
                 Dim x As Double = Rtimesi / P
@@ -112,6 +116,8 @@ Partial Public Class Form2
             ' occurs during calculation
         Catch
             MsgBox("Unable to perform calculations." + Chr(13) + Chr(10) + "Make sure all values entered are valid numbers.")
+            ' the result no longer matches the entries: gray it and enable Calculate again
+            gray()
         End Try
     End Sub
 

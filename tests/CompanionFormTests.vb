@@ -28,7 +28,7 @@ Public Class CompanionFormTests
     End Sub
 
     <Fact>
-    Sub ContributionNeededCountsYearsGivesZeroWithoutGrowthAndRejectsText()
+    Sub ContributionNeededCountsYearsSplitsTheSumWithoutGrowthAndRejectsText()
         Using form = Open(Of Form2)()
             Enter(form, "txt_FutureValue", "1000")
             Enter(form, "txt_AnnualYield", "12")
@@ -39,6 +39,10 @@ Public Class CompanionFormTests
             Enter(form, "txt_AnnualYield", "")
             Click(form, "btn_Calculate")
             Assert.Equal("0", Shown(form, "txt_AnnualYield"))
+            ' no yield: 1000 paid in 24 equal months
+            Assert.Equal("$41.67", Shown(form, "lbl_ResultsDisplay"))
+            Enter(form, "txt_Time", "0")
+            Click(form, "btn_Calculate")
             Assert.Equal("0", Shown(form, "lbl_ResultsDisplay"))
             Enter(form, "txt_Time", "two")
             Assert.StartsWith("Unable to perform calculations.", MessageShownBy(Sub() Click(form, "btn_Calculate")))
