@@ -60,7 +60,7 @@ Public Class Form3
 
             ' Editing the deposit text here fires txt_Deposit_TextChanged, which grays the fields
             ' and enables the button. The disable and black-color steps after the Try must stay
-            ' last to undo that.
+            ' last to undo that after a successful calculation.
             RemoveChar(txt_Deposit, "$")
             Deposit = Single.Parse(txt_Deposit.Text)
 
@@ -71,6 +71,9 @@ Public Class Form3
 
         Catch ex As Exception
             MsgBox("Unable to perform calculations." & vbCrLf & "Make sure all values entered are valid numbers.")
+            ' The results no longer match the entries: leave them gray and Calculate enabled.
+            txt_Deposit_TextChanged(0, e)
+            Exit Sub
         End Try
 
         'Disable button
