@@ -115,7 +115,7 @@ Partial Public Class Form2
             ' The Catch coding determines the error message that is displayed to the user if a errror
             ' occurs during calculation
         Catch
-            MsgBox("Unable to perform calculations." + Chr(13) + Chr(10) + "Make sure all values entered are valid numbers.")
+            MsgBox("Unable to perform calculations." + vbCrLf + "Make sure all values entered are valid numbers.")
             ' the result no longer matches the entries: gray it and enable Calculate again
             gray()
         End Try
