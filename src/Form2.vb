@@ -83,8 +83,8 @@ Partial Public Class Form2
             ' sets FV (future value) as the value entered by the user into txt_FutureValue
             FV = Double.Parse(txt_FutureValue.Text)
 
-            ' (FV * i) is calculated once and stored in Rtimesi
-            Dim Rtimesi As Double = FV * i
+            ' (FV * i) is calculated once and stored in FVtimesi
+            Dim FVtimesi As Double = FV * i
 
             ' Calculates the value for P, using the equation (1 + i)^n - 1
             P = (1 + i) ^ n - 1
@@ -104,7 +104,7 @@ Partial Public Class Form2
                 End If
             Else
                 ' Equation to calculate the answer
-                Dim x As Double = Rtimesi / P
+                Dim x As Double = FVtimesi / P
 
                 ' Formats the answer x as currency ($0.00) and places this value in the results
                 ' label (lbl_ResultsDisplay)
