@@ -37,10 +37,6 @@ Public Class Form1
     ''' </summary>
     Private Sub grayall()
         lbl_ResultsDisplay1.ForeColor = Color.Gray
-        lbl_ResultsDisplay2.ForeColor = Color.Gray
-        lbl_ResultsDisplay3.ForeColor = Color.Gray
-
-        lbl_ResultsDisplay1.ForeColor = Color.Gray
         lbl_ResultsDisplay1.BackColor = Color.PaleGoldenrod
         lbl_ResultsDisplay2.ForeColor = Color.Gray
         lbl_ResultsDisplay2.BackColor = Color.PaleGoldenrod
@@ -53,10 +49,6 @@ Public Class Form1
     ''' Marks the results as current and disables Calculate until an input changes again.
     ''' </summary>
     Private Sub blackall()
-        lbl_ResultsDisplay1.ForeColor = Color.Black
-        lbl_ResultsDisplay2.ForeColor = Color.Black
-        lbl_ResultsDisplay3.ForeColor = Color.Black
-
         lbl_ResultsDisplay1.ForeColor = Color.Black
         lbl_ResultsDisplay1.BackColor = Color.White
         lbl_ResultsDisplay2.ForeColor = Color.Black
